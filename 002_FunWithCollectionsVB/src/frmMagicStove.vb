@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 Imports System.Reflection
-Imports FunWithCollectionsVB.MagicStove
+Imports MagicStove
 
 Public Class frmMagicStove
 
