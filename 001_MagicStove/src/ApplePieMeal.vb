@@ -4,15 +4,15 @@
 Public Class ApplePieMeal
     Implements IMeal
 
-    Public ReadOnly Property Calories As Integer Implements IMeal.Calories
-        Get
-            Return 1680
-        End Get
-    End Property
-
     Public ReadOnly Property Name As String Implements IMeal.Name
         Get
             Return "Apple pie"
+        End Get
+    End Property
+
+    Public ReadOnly Property Calories As Integer Implements IMeal.Calories
+        Get
+            Return 1680
         End Get
     End Property
 End Class

@@ -4,15 +4,15 @@
 Public Class SpaghettiMeal
     Implements IMeal
 
-    Public ReadOnly Property Calories As Integer Implements IMeal.Calories
-        Get
-            Return 500
-        End Get
-    End Property
-
     Public ReadOnly Property Name As String Implements IMeal.Name
         Get
             Return "Spaghetti"
+        End Get
+    End Property
+
+    Public ReadOnly Property Calories As Integer Implements IMeal.Calories
+        Get
+            Return 500
         End Get
     End Property
 End Class
