@@ -29,7 +29,7 @@ Public Class ApplePieRecipe
 
     Public Overrides ReadOnly Property Name As String
         Get
-            Return "Applie pie"
+            Return "Apple pie"
         End Get
     End Property
 

@@ -15,7 +15,10 @@ Public MustInherit Class BaseRecipe
         For Each neededIngredientKV As KeyValuePair(Of IIngredient, Integer) In Me.NeededIngredients
             ' Contains is an at-least test: stock 3 meets a need of 2 and leaves 1.
             If Not ingredients.Contains(neededIngredientKV) Then Throw New NotEnoughIngredientsException(Me)
-            'Subtract the amount of ingredientamount if the requirements are met
+        Next
+
+        For Each neededIngredientKV As KeyValuePair(Of IIngredient, Integer) In Me.NeededIngredients
+            'Subtract the amount of ingredientamount once all the requirements are met
             ingredients.Add(neededIngredientKV.Key, -neededIngredientKV.Value)
         Next
 

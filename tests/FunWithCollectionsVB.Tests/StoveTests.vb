@@ -57,12 +57,14 @@ Public Class StoveTests
     End Sub
 
     <Fact>
-    Public Sub CookWithoutTheNeedsThrowsNotEnoughIngredients()
+    Public Sub CookWithoutTheNeedsThrowsNotEnoughIngredientsAndTakesNothing()
         Dim stock As New Ingredients()
+        stock.Add(New Spaghetti(), 5)
         stock.Add(New Tomato(), 3)
 
         Assert.Throws(Of NotEnoughIngredientsException)(Sub() Call New SpaghettiRecipe().Cook(stock))
 
+        Assert.Equal(5, stock(New Spaghetti()))
         Assert.Equal(3, stock(New Tomato()))
     End Sub
 
