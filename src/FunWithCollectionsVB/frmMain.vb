@@ -12,14 +12,14 @@ Public Class frmMain
 
     'Cult class
     Private Sub btnCult_Click(sender As Object, e As EventArgs) Handles btnCult.Click
-        Dim frmCultGarage As New frmCult
-        frmCultGarage.Show()
+        Dim frmCultMembers As New frmCult
+        frmCultMembers.Show()
     End Sub
 
     'Organised cult code
     Private Sub btnOrganisedCult_Click(sender As Object, e As EventArgs) Handles btnOrganisedCult.Click
-        Dim frmCult As New frmOrganisedCult
-        frmCult.Show()
+        Dim frmOrganised As New frmOrganisedCult
+        frmOrganised.Show()
     End Sub
 
     'MagicStove class
