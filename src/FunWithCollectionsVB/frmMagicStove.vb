@@ -52,9 +52,8 @@ Public Class frmMagicStove
 
         ' Only types whose direct base is BaseIngredient are listed, sorted by type name; each
         ' needs a public parameterless constructor, or CreateInstance throws and Load fails.
-        For Each st In From st1 In [Assembly].GetAssembly(GetType(Stove)).GetTypes() Where st1.BaseType Is GetType(BaseIngredient) Order By st1.Name
-            Dim instance = Activator.CreateInstance(st)
-            cbxIngredients.Items.Add(instance)
+        For Each ingredientType In From assemblyType In [Assembly].GetAssembly(GetType(Stove)).GetTypes() Where assemblyType.BaseType Is GetType(BaseIngredient) Order By assemblyType.Name
+            cbxIngredients.Items.Add(Activator.CreateInstance(ingredientType))
         Next
     End Sub
 
